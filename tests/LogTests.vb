@@ -1,0 +1,33 @@
+Public Class LogTests
+
+    <Fact>
+    Public Sub ActionsAppendTheirDatedLinesOnlyWhileLoggingIsAllowed()
+        Dim folder = Fresh()
+        Dim log = IO.Path.Combine(folder, "Log.txt")
+        Dim f = Forms.Form1
+        f.Show()
+        SaveSetting("QuametorsTimer", "Log", "Allow", "No")
+        f.Button1.PerformClick()
+        Assert.False(IO.File.Exists(log))
+
+        SaveSetting("QuametorsTimer", "Log", "Allow", "Yes")
+        f.Button2.PerformClick()
+        f.Button1.PerformClick()
+        Dim day = CStr(Today)
+        Assert.Equal(vbNewLine & day & " :  : Paused Timing" & vbNewLine & day & " :  : Started Timing", IO.File.ReadAllText(log))
+    End Sub
+
+    <Fact>
+    Public Sub DisplayLogFileShowsLogTxtAndCloses()
+        Dim folder = Fresh()
+        IO.File.WriteAllText(IO.Path.Combine(folder, "Log.txt"), "one" & vbNewLine & "two")
+        Dim f = Forms.Form1
+        f.Show()
+        f.Button8.PerformClick()
+        Dim p = Forms.problem
+        Assert.True(p.Visible)
+        Assert.Equal("one" & vbNewLine & "two", p.TextBox1.Text)
+        p.Button1.PerformClick()
+        Assert.True(p.IsDisposed)
+    End Sub
+End Class

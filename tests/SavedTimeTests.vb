@@ -1,0 +1,35 @@
+Public Class SavedTimeTests
+
+    <Fact>
+    Public Sub SaveStoresTheSixValuesAndWritesTheTimeIntoTheChosenFolder()
+        Dim folder = Fresh()
+        Dim f = Forms.Form1
+        f.Show()
+        f.Button1.PerformClick()
+        f.Button2.PerformClick()
+        f.years1 = "1" : f.months1 = "2" : f.days1 = "3" : f.hours1 = "4" : f.minutes1 = "5" : f.seconds1 = "6"
+        f.FolderBrowserDialog1.SelectedPath = folder
+        Answering(Sub(dialog) Button(dialog, "OK").PerformClick(), Sub() f.Button4.PerformClick())
+
+        Dim values = {"Years", "Months", "Days", "Hours", "Minutes", "Seconds"}.Select(Function(k) GetSetting("QuametorsTimer", "SavedTime", k))
+        Assert.Equal({"1", "2", "3", "4", "5", "6"}, values)
+        Dim file = Assert.Single(IO.Directory.GetFiles(folder, "*.txt"))
+        Assert.StartsWith(vbNewLine & "Time : [hours/minutes/seconds]4:5:6", IO.File.ReadAllText(file))
+    End Sub
+
+    <Fact>
+    Public Sub OpenRecentTimeShowsTheSavedValuesAndTheCountersKeepTheirs()
+        Fresh()
+        For Each k In {"Years", "Months", "Days", "Hours", "Minutes", "Seconds"}
+            SaveSetting("QuametorsTimer", "SavedTime", k, k.Length.ToString())
+        Next
+        Dim f = Forms.Form1
+        f.Show()
+        f.seconds1 = "9"
+        f.Button5.PerformClick()
+        Assert.Equal("Years : 5", f.years.Text)
+        Assert.Equal("Approx Months : 6", f.months.Text)
+        Assert.Equal("Seconds : 7", f.seconds.Text)
+        Assert.Equal("9", f.seconds1)
+    End Sub
+End Class
