@@ -2,9 +2,7 @@ Public Class AboutTests
 
     <Fact>
     Public Sub AboutShowsTheNameAndTheAssemblysVersionAndCloses()
-        Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
         f.Button6.PerformClick()
         Dim a = Forms.About
         Assert.True(a.Visible)

@@ -2,13 +2,11 @@ Public Class DesignTests
 
     <Fact>
     Public Sub ModifyOpensDesignAndThePictureChosenThereBecomesTheBackground()
-        Dim folder = Fresh()
-        Dim picture = IO.Path.Combine(folder, "mine.png")
+        Dim f = ShownForm1()
+        Dim picture = IO.Path.Combine(CurDir(), "mine.png")
         Using b As New Bitmap(3, 2)
             b.Save(picture, Imaging.ImageFormat.Png)
         End Using
-        Dim f = Forms.Form1
-        f.Show()
         Dim theme = f.BackgroundImage
         Dim o = Forms.Options
         o.Show()

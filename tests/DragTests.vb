@@ -2,9 +2,7 @@ Public Class DragTests
 
     <Fact>
     Public Sub DraggingTheBorderlessWindowMovesItWithTheCursor()
-        Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
         Cursor.Position = New Point(200, 200)
         Raise(f, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Assert.True(f.Timer3.Enabled)

@@ -33,6 +33,13 @@ Friend Module Helpers
         Return folder
     End Function
 
+    ''' <summary>Form1 shown as the program shows it, after a fresh start.</summary>
+    Friend Function ShownForm1() As Global.Timer.Form1
+        Fresh()
+        Forms.Form1.Show()
+        Return Forms.Form1
+    End Function
+
     ''' <summary>Raises an event the way its component does, through its protected On method.</summary>
     Friend Sub Raise(ByVal target As Object, ByVal onMethod As String, ByVal e As EventArgs)
         target.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})

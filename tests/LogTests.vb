@@ -2,10 +2,8 @@ Public Class LogTests
 
     <Fact>
     Public Sub ActionsAppendTheirDatedLinesOnlyWhileLoggingIsAllowed()
-        Dim folder = Fresh()
-        Dim log = IO.Path.Combine(folder, "Log.txt")
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
+        Dim log = IO.Path.Combine(CurDir(), "Log.txt")
         SaveSetting("QuametorsTimer", "Log", "Allow", "No")
         f.Button1.PerformClick()
         Assert.False(IO.File.Exists(log))
@@ -19,10 +17,8 @@ Public Class LogTests
 
     <Fact>
     Public Sub DisplayLogFileShowsLogTxtAndCloses()
-        Dim folder = Fresh()
-        IO.File.WriteAllText(IO.Path.Combine(folder, "Log.txt"), "one" & vbNewLine & "two")
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
+        IO.File.WriteAllText(IO.Path.Combine(CurDir(), "Log.txt"), "one" & vbNewLine & "two")
         f.Button8.PerformClick()
         Dim p = Forms.problem
         Assert.True(p.Visible)

@@ -2,9 +2,7 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub ApplySavesTheThemeAndTheLogChoiceAndRestylesForm1()
-        Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
         Dim o = Forms.Options
         o.Show()
         o.ComboBox1.SelectedItem = "Default"
@@ -19,9 +17,7 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub AnUnknownThemeFallsThroughToTheScratchLifeLook()
-        Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
         Dim o = Forms.Options
         o.Show()
         o.ComboBox1.Text = "Nonesuch"

@@ -2,9 +2,8 @@ Public Class SavedTimeTests
 
     <Fact>
     Public Sub SaveStoresTheSixValuesAndWritesTheTimeIntoTheChosenFolder()
-        Dim folder = Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
+        Dim folder = CurDir()
         f.Button1.PerformClick()
         f.Button2.PerformClick()
         f.years1 = "1" : f.months1 = "2" : f.days1 = "3" : f.hours1 = "4" : f.minutes1 = "5" : f.seconds1 = "6"

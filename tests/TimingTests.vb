@@ -2,9 +2,7 @@ Public Class TimingTests
 
     <Fact>
     Public Sub TheButtonsStartAndPauseTimer1()
-        Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
         f.Button1.PerformClick()
         Assert.True(f.Timer1.Enabled)
         Assert.False(f.Button1.Enabled OrElse f.Button4.Enabled OrElse f.CheckBox1.Enabled)
@@ -18,9 +16,7 @@ Public Class TimingTests
 
     <Fact>
     Public Sub TheTrayStartsAndPausesTimer1WithTheButtonsAndItemsInStep()
-        Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
         f.StartTimingToolStripMenuItem.PerformClick()
         Assert.True(f.Timer1.Enabled AndAlso f.Button2.Enabled)
         Assert.False(f.StartTimingToolStripMenuItem.Enabled OrElse f.Button1.Enabled OrElse f.Button4.Enabled)
@@ -38,9 +34,7 @@ Public Class TimingTests
 
     <Fact>
     Public Sub OneTickCarriesEachFullUnitIntoTheNext()
-        Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
         f.seconds1 = "59" : f.minutes1 = "59" : f.hours1 = "23" : f.days1 = "29" : f.months1 = "11"
         Tick(f.Timer1)
         Tick(f.Timer2)
@@ -52,9 +46,7 @@ Public Class TimingTests
 
     <Fact>
     Public Sub ACarryStopsAtTheFirstUnitThatIsNotFull()
-        Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
         f.seconds1 = "59" : f.minutes1 = "58"
         Tick(f.Timer1)
         Tick(f.Timer2)
@@ -65,9 +57,7 @@ Public Class TimingTests
 
     <Fact>
     Public Sub StopResetsTheCountersAndUnlocksTheAlert()
-        Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
         f.Button1.PerformClick()
         f.hours1 = "3"
         Tick(f.Timer1)
@@ -83,9 +73,7 @@ Public Class TimingTests
 
     <Fact>
     Public Sub TheAlertShowsItsBalloonOnceWhenTheTextMatchesTheCounter()
-        Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
         f.CheckBox1.Checked = True
         Assert.True(f.TextBox1.Enabled AndAlso f.ComboBox1.Enabled)
         f.ComboBox1.Text = "Seconds"
@@ -103,9 +91,7 @@ Public Class TimingTests
 
     <Fact>
     Public Sub AMinimizedWindowHidesIntoTheTrayAndOpenShowsIt()
-        Fresh()
-        Dim f = Forms.Form1
-        f.Show()
+        Dim f = ShownForm1()
         f.WindowState = FormWindowState.Minimized
         Assert.True(WaitFor(Function() f.WindowState = FormWindowState.Minimized))
         Tick(f.Timer2)
@@ -120,9 +106,7 @@ Public Class TimingTests
     Public Sub TheMinimizePanelsOfTheBorderlessThemesMinimize()
         Dim panels As Func(Of Global.Timer.Form1, Panel)() = {Function(x) x.Panel2, Function(x) x.Panel4}
         For Each panel In panels
-            Fresh()
-            Dim f = Forms.Form1
-            f.Show()
+            Dim f = ShownForm1()
             Raise(panel(f), "OnClick", EventArgs.Empty)
             Assert.True(WaitFor(Function() f.WindowState = FormWindowState.Minimized), panel(f).Name)
         Next
