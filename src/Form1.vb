@@ -411,16 +411,15 @@ Public Class Form1
         SaveSetting("QuametorsTimer", "SavedTime", "Days", days1)
         SaveSetting("QuametorsTimer", "SavedTime", "Minutes", minutes1)
         SaveSetting("QuametorsTimer", "SavedTime", "Seconds", seconds1)
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         'Save to file
         strcontents = hours1 & ":" & minutes1 & ":" & seconds1
         ' The file name is the current second times the current hour. At 14:05:30 it is 30 × 14 =
         ' 420, giving "420.txt". Any time with hour 0 or second 0 gives "0.txt", and names repeat
-        ' through the day.
+        ' through the day, so a later save with the same name adds its line to that file.
         path = My.Computer.Clock.LocalTime.TimeOfDay.Seconds * My.Computer.Clock.LocalTime.TimeOfDay.Hours
-        ' A StreamWriter opened with only a path overwrites any file of the same name.
-        writer = New System.IO.StreamWriter(FolderBrowserDialog1.SelectedPath & "/" & path & ".txt")
+        writer = New System.IO.StreamWriter(FolderBrowserDialog1.SelectedPath & "/" & path & ".txt", True)
         writer.Write(vbNewLine & "Time : [hours/minutes/seconds]" & strcontents & "           " & My.Computer.Clock.LocalTime.Date)
         writer.Close()
         If My.Computer.FileSystem.FileExists(FolderBrowserDialog1.SelectedPath & "/" & path & ".txt") Then
