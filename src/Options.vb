@@ -100,16 +100,26 @@ Public Class Options
             ' Apply stays disabled until a check box or the theme list changes again.
             Button1.Enabled = False
             ' Copy only when the file is absent, because CopyFile without overwrite fails if the
-            ' target already exists.
+            ' target already exists. The copy is of the running program itself, wherever it was
+            ' started from. The all-users folder needs an administrator, so a denied copy or
+            ' delete is told to the user.
             If My.Computer.FileSystem.FileExists("C:\Documents and Settings\All Users\Start Menu\Programs\Startup\Timer.exe") Then
             Else
-                My.Computer.FileSystem.CopyFile(CurDir() + "\Timer.exe", "C:\Documents and Settings\All Users\Start Menu\Programs\Startup\Timer.exe")
+                Try
+                    My.Computer.FileSystem.CopyFile(Reflection.Assembly.GetExecutingAssembly().Location, "C:\Documents and Settings\All Users\Start Menu\Programs\Startup\Timer.exe")
+                Catch ex As UnauthorizedAccessException
+                    MsgBox(ex.Message)
+                End Try
             End If
         Else
             SaveSetting("Quametors Timer 8", "Startup", "Start", "False")
             Button1.Enabled = False
             If My.Computer.FileSystem.FileExists("C:\Documents and Settings\All Users\Start Menu\Programs\Startup\Timer.exe") Then
-                My.Computer.FileSystem.DeleteFile("C:\Documents and Settings\All Users\Start Menu\Programs\Startup\Timer.exe")
+                Try
+                    My.Computer.FileSystem.DeleteFile("C:\Documents and Settings\All Users\Start Menu\Programs\Startup\Timer.exe")
+                Catch ex As UnauthorizedAccessException
+                    MsgBox(ex.Message)
+                End Try
             End If
         End If
     End Sub

@@ -3,8 +3,8 @@ Public Class StartupTests
 
     <Fact>
     Public Sub ApplyCopiesTheProgramIntoStartupAndAStartWithTheFlagTimesMinimized()
+        ' The working folder is not the program's own, and holds no Timer.exe.
         Dim folder = Fresh()
-        IO.File.Copy(GetType(Global.Timer.Form1).Assembly.Location, IO.Path.Combine(folder, "Timer.exe"))
         Dim o = Forms.Options
         o.Show()
         o.CheckBox2.Checked = True
