@@ -16,8 +16,17 @@ Public Class LogTests
     End Sub
 
     <Fact>
-    Public Sub DisplayLogFileShowsLogTxtAndCloses()
+    Public Sub DisplayLogFileShowsLogTxtOrNothingBeforeTheFirstLineAndCloses()
         Dim f = ShownForm1()
+        Dim errors As New List(Of String)
+        Answering(Sub(dialog)
+                      errors.Add(dialog.Text)
+                      dialog.Close()
+                  End Sub, Sub() f.Button8.PerformClick())
+        Assert.Empty(errors)
+        Assert.Equal("", Forms.problem.TextBox1.Text)
+        Forms.problem.Close()
+
         IO.File.WriteAllText(IO.Path.Combine(CurDir(), "Log.txt"), "one" & vbNewLine & "two")
         f.Button8.PerformClick()
         Dim p = Forms.problem
