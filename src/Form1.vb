@@ -22,18 +22,21 @@ Public Class Form1
             minutes1 += 1
             minutes.Text = "Minutes : " & minutes1
             seconds1 = 0
+            seconds.Text = "Seconds : " & seconds1
         End If
 
         If minutes1 = 60 Then
             hours1 += 1
             hours.Text = "Hours : " & hours1
             minutes1 = 0
+            minutes.Text = "Minutes : " & minutes1
         End If
 
         If hours1 = 24 Then
             days1 += 1
             days.Text = "Days : " & days1
             hours1 = 0
+            hours.Text = "Hours : " & hours1
         End If
 
         ' A month is counted as 30 days and a year as 12 of those, so one year here is 12 × 30 =
@@ -42,12 +45,14 @@ Public Class Form1
             months1 += 1
             months.Text = "Approx Months : " & months1
             days1 = 0
+            days.Text = "Days : " & days1
         End If
 
         If months1 = 12 Then
             years1 += 1
             years.Text = "Years : " & years1
             months1 = 0
+            months.Text = "Approx Months : " & months1
         End If
         ' The tray tooltip shows only the part below one day, since hours wraps at 24.
         NotifyIcon1.Text = "Total Time : " & hours1 & ":" & minutes1 & ":" & seconds1
@@ -247,6 +252,8 @@ Public Class Form1
         Button1.Enabled = True
         Button2.Enabled = False
         Button3.Enabled = False
+        StartTimingToolStripMenuItem.Enabled = True
+        PauseTimingToolStripMenuItem.Enabled = False
         milliseconds = "0"
         seconds1 = "0"
         minutes1 = "0"

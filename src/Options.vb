@@ -135,9 +135,12 @@ Public Class Options
         Else
             CheckBox2.Checked = False
         End If
-        ' Setting the text can raise SelectedIndexChanged, which enables Apply, so disabling Apply
-        ' must stay last.
+        ' The saved theme is shown without SelectedIndexChanged, so a saved "Modify. . ." does not
+        ' open the design window again. The check box changes above enable Apply, so disabling
+        ' Apply must stay last.
+        RemoveHandler ComboBox1.SelectedIndexChanged, AddressOf ComboBox1_SelectedIndexChanged_1
         ComboBox1.Text = GetSetting("QuametorsTimer", "Themes", "Selected Theme", "")
+        AddHandler ComboBox1.SelectedIndexChanged, AddressOf ComboBox1_SelectedIndexChanged_1
         Button1.Enabled = False
     End Sub
 

@@ -40,7 +40,7 @@ Public Class TimingTests
         Tick(f.Timer2)
         Assert.Equal("1:0:0:0:0:0", f.Label2.Text)
         Assert.Equal("Years : 1", f.years.Text)
-        Assert.Equal("Approx Months : 12", f.months.Text)
+        Assert.Equal("Approx Months : 0", f.months.Text)
         Assert.Equal("Total Time : 0:0:0", f.NotifyIcon1.Text)
     End Sub
 
