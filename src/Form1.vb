@@ -68,7 +68,7 @@ Public Class Form1
             ' folder. The leading newline puts each entry on its own line. The Date part has no
             ' time of day, so entries carry only the day. Logging runs only when Allow is exactly
             ' "Yes".
-            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & CType(My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, String), True)
+            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, True)
 
         End If
         ' While running, the alert settings and Save are locked. Start does not reset the
@@ -91,7 +91,7 @@ Public Class Form1
 
             Dim message As String
             message = "Paused Timing"
-            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & CType(My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, String), True)
+            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, True)
 
         End If
         CheckBox1.Enabled = False
@@ -216,7 +216,7 @@ Public Class Form1
 
                 Dim message As String
                 message = "Started Timing"
-                My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & CType(My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, String), True)
+                My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, True)
 
             End If
 
@@ -239,7 +239,7 @@ Public Class Form1
 
             Dim message As String
             message = "Stopped Timing"
-            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & CType(My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, String), True)
+            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, True)
 
         End If
 
@@ -407,7 +407,7 @@ Public Class Form1
             'Log files! Use these to debug!
             Dim message As String
             message = "Saved Time"
-            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & CType(My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, String), True)
+            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, True)
 
         End If
         ' SaveSetting stores these under the current user's VB and VBA Program Settings in the
@@ -513,7 +513,7 @@ Public Class Form1
 
             Dim message As String
             message = "Opened Time"
-            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & CType(My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, String), True)
+            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, True)
 
         End If
         ' Only the labels show the saved values. The counters keep their current count, and each
@@ -580,7 +580,7 @@ Public Class Form1
 
             Dim message As String
             message = "Paused Timing"
-            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & CType(My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, String), True)
+            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, True)
 
         End If
         CheckBox1.Enabled = False
@@ -605,7 +605,7 @@ Public Class Form1
 
             Dim message As String
             message = "Started Timing"
-            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & CType(My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, String), True)
+            My.Computer.FileSystem.WriteAllText(CurDir() & "/Log.txt", vbNewLine & My.Computer.Clock.LocalTime.Date & " : " & GetSetting("QuametorsTimer", "Startup", "Name") & " : " & message, True)
 
         End If
         CheckBox1.Enabled = False

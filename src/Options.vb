@@ -16,7 +16,7 @@ Public Class Options
         ' The log line is gated on the logging choice saved by the previous Apply, because the new
         ' choice is only saved further down.
         If GetSetting("QuametorsTimer", "Log", "Allow", "") = "Yes" Then
-            My.Computer.FileSystem.WriteAllText(CurDir() + "/Log.txt", vbNewLine + My.Computer.Clock.LocalTime.Date + " : " + GetSetting("QuametorsTimer", "Startup", "Name", "") + " : " + ("Applied New Options"), True)
+            My.Computer.FileSystem.WriteAllText(CurDir() + "/Log.txt", vbNewLine + My.Computer.Clock.LocalTime.Date + " : " + GetSetting("QuametorsTimer", "Startup", "Name", "") + " : " + "Applied New Options", True)
         End If
         Dim allow As String
         SaveSetting("QuametorsTimer", "Themes", "Selected Theme", ComboBox1.Text)
