@@ -18,13 +18,10 @@ Public Class Options
         If GetSetting("QuametorsTimer", "Log", "Allow", "") = "Yes" Then
             My.Computer.FileSystem.WriteAllText(CurDir() + "/Log.txt", vbNewLine + My.Computer.Clock.LocalTime.Date + " : " + GetSetting("QuametorsTimer", "Startup", "Name", "") + " : " + "Applied New Options", True)
         End If
-        Dim allow As String
         SaveSetting("QuametorsTimer", "Themes", "Selected Theme", ComboBox1.Text)
         If CheckBox1.Checked = True Then
-            allow = True
             SaveSetting("QuametorsTimer", "Log", "Allow", "Yes")
         Else
-            allow = False
             SaveSetting("QuametorsTimer", "Log", "Allow", "No")
         End If
         ' An empty combo box is stored as Orb. Any other unmatched text, such as "Modify. . .",
