@@ -195,8 +195,7 @@ Public Class Form1
 
             End If
         End If
-        ' The text is converted to the Integer interval, 2 ms.
-        Timer3.Interval = "2"
+        Timer3.Interval = 2
         refpositions()
         seconds1 = "0"
         minutes1 = "0"
