@@ -15,8 +15,8 @@ Public Class Options
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The log line is gated on the logging choice saved by the previous Apply, because the new
         ' choice is only saved further down.
-        If GetSetting("QuametorsTimer", "Log", "Allow", "") = "Yes" Then
-            My.Computer.FileSystem.WriteAllText(CurDir() + "/Log.txt", vbNewLine + My.Computer.Clock.LocalTime.Date + " : " + GetSetting("QuametorsTimer", "Startup", "Name", "") + " : " + "Applied New Options", True)
+        If GetSetting("QuametorsTimer", "Log", "Allow") = "Yes" Then
+            My.Computer.FileSystem.WriteAllText(CurDir() + "/Log.txt", vbNewLine + My.Computer.Clock.LocalTime.Date + " : " + GetSetting("QuametorsTimer", "Startup", "Name") + " : " + "Applied New Options", True)
         End If
         SaveSetting("QuametorsTimer", "Themes", "Selected Theme", ComboBox1.Text)
         If CheckBox1.Checked = True Then
@@ -26,10 +26,10 @@ Public Class Options
         End If
         ' An empty combo box is stored as Orb. Any other unmatched text, such as "Modify. . .",
         ' falls through to the ScratchLife look.
-        If GetSetting("QuametorsTimer", "Themes", "Selected Theme", "") = "" Then
+        If GetSetting("QuametorsTimer", "Themes", "Selected Theme") = "" Then
             SaveSetting("QuametorsTimer", "Themes", "Selected Theme", "Orb")
         End If
-        If GetSetting("QuametorsTimer", "Themes", "Selected Theme", "") = "Clean" Then
+        If GetSetting("QuametorsTimer", "Themes", "Selected Theme") = "Clean" Then
             Form1.BackgroundImage = My.Resources.Clean
             Form1.FormBorderStyle = Windows.Forms.FormBorderStyle.None
             Form1.ShowIcon = False
@@ -39,7 +39,7 @@ Public Class Options
             Form1.Panel3.Enabled = False
             Form1.Panel4.Enabled = False
             Form1.Label3.ForeColor = Color.White
-        ElseIf GetSetting("QuametorsTimer", "Themes", "Selected Theme", "") = "Default" Then
+        ElseIf GetSetting("QuametorsTimer", "Themes", "Selected Theme") = "Default" Then
             Form1.BackgroundImage = My.Resources._Default
             Form1.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
             Form1.ShowIcon = True
@@ -49,7 +49,7 @@ Public Class Options
             Form1.Panel3.Enabled = False
             Form1.Panel4.Enabled = False
             Form1.Label3.ForeColor = Color.Black
-        ElseIf GetSetting("QuametorsTimer", "Themes", "Selected Theme", "") = "Chroma" Then
+        ElseIf GetSetting("QuametorsTimer", "Themes", "Selected Theme") = "Chroma" Then
             Form1.BackgroundImage = My.Resources.Chroma
             Form1.FormBorderStyle = Windows.Forms.FormBorderStyle.None
             Form1.ShowIcon = False
@@ -69,7 +69,7 @@ Public Class Options
             Form1.Panel3.Enabled = True
             Form1.Panel4.Enabled = True
             Form1.Label3.ForeColor = Color.Black
-            If GetSetting("QuametorsTimer", "Themes", "Selected Theme", "") = "Orb" Then
+            If GetSetting("QuametorsTimer", "Themes", "Selected Theme") = "Orb" Then
                 Form1.BackgroundImage = My.Resources.Orb
                 Form1.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 Form1.ShowIcon = False
@@ -80,7 +80,7 @@ Public Class Options
                 Form1.Panel4.Enabled = False
                 Form1.Label3.ForeColor = Color.White
             End If
-            If GetSetting("QuametorsTimer", "Themes", "Selected Theme", "") = "LavaFlow" Then
+            If GetSetting("QuametorsTimer", "Themes", "Selected Theme") = "LavaFlow" Then
                 Form1.BackgroundImage = My.Resources.LavaFlow
                 Form1.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 Form1.ShowIcon = False
@@ -127,7 +127,7 @@ Public Class Options
 
     Private Sub Options_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A missing value reads as an empty string, so only a stored "True" checks the box.
-        If GetSetting("Quametors Timer 8", "Startup", "Start", "") = "True" Then
+        If GetSetting("Quametors Timer 8", "Startup", "Start") = "True" Then
             CheckBox2.Checked = True
         Else
             CheckBox2.Checked = False
@@ -136,7 +136,7 @@ Public Class Options
         ' open the design window again. The check box changes above enable Apply, so disabling
         ' Apply must stay last.
         RemoveHandler ComboBox1.SelectedIndexChanged, AddressOf ComboBox1_SelectedIndexChanged_1
-        ComboBox1.Text = GetSetting("QuametorsTimer", "Themes", "Selected Theme", "")
+        ComboBox1.Text = GetSetting("QuametorsTimer", "Themes", "Selected Theme")
         AddHandler ComboBox1.SelectedIndexChanged, AddressOf ComboBox1_SelectedIndexChanged_1
         Button1.Enabled = False
     End Sub
